@@ -12,7 +12,7 @@ Public Class Form1
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         ' The path is resolved against the working directory, not the executable's folder.
-        PictureBox1.Image = Image.FromFile("obj\1.png")
+        PictureBox1.Image = Image.FromFile("obj/1.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         ' An Integer argument is stored as a DWORD value.
@@ -21,7 +21,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\3.png")
+        PictureBox1.Image = Image.FromFile("obj/3.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 3)
@@ -29,7 +29,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\4.png")
+        PictureBox1.Image = Image.FromFile("obj/4.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 4)
@@ -37,7 +37,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\5.png")
+        PictureBox1.Image = Image.FromFile("obj/5.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 5)
@@ -45,7 +45,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\6.png")
+        PictureBox1.Image = Image.FromFile("obj/6.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 6)
@@ -53,7 +53,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\6.png")
+        PictureBox1.Image = Image.FromFile("obj/6.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 0)
@@ -92,7 +92,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj\2.png")
+        PictureBox1.Image = Image.FromFile("obj/2.png")
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 2)
