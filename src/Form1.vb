@@ -11,8 +11,9 @@ Public Class Form1
     ''' handler writes its value either way. Each handler stores its button number minus one.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        ' The path is resolved against the working directory, not the executable's folder.
-        PictureBox1.Image = Image.FromFile("obj/1.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        ' The path is resolved against the program's folder, not the working directory.
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/1.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         ' An Integer argument is stored as a DWORD value.
@@ -21,7 +22,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/3.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/3.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 3)
@@ -29,7 +31,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/4.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/4.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 4)
@@ -37,7 +40,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/5.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/5.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 5)
@@ -45,7 +49,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/6.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/6.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 6)
@@ -53,7 +58,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/6.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/6.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 0)
@@ -67,9 +73,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim key As Microsoft.Win32.RegistryKey
-        ' The Preferences key must already exist for the current user, since OpenSubKey returns
-        ' Nothing otherwise.
-        key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
+        ' CreateSubKey opens the Preferences key, or creates it for a user whose player never ran.
+        key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\MediaPlayer\Preferences")
         ' GetValue returns Nothing when the value is absent, which becomes empty text. TextBox1 is
         ' hidden and only holds this text for the comparisons below.
         TextBox1.Text = key.GetValue("LibraryBackgroundImage")
@@ -92,7 +97,8 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        PictureBox1.Image = Image.FromFile("obj/2.png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "obj/2.png"))
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\MediaPlayer\Preferences", True)
         key.SetValue("LibraryBackgroundImage", 2)

@@ -7,8 +7,8 @@ Public Class Form1Tests
     Private Const PreferencesPath As String = "Software\Microsoft\MediaPlayer\Preferences"
 
     Public Sub New()
-        ' Form1 loads its previews from obj/ under the working directory.
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        ' Form1 finds its previews in obj/ beside the program, whatever the working directory.
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
     End Sub
 
     Private Shared Property Stored As Object
@@ -49,14 +49,21 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub StoredValueOutsideTheSkinsChecksNoButtonAtLoad()
-        Stored = 7
+    <Theory>
+    <InlineData(7)>
+    <InlineData(Nothing)>
+    Public Sub NoPreferencesKeyOrStoredValueOutsideTheSkinsChecksNoButtonAtLoad(value As Object)
+        If value Is Nothing Then
+            Registry.CurrentUser.DeleteSubKeyTree(PreferencesPath, False)
+        Else
+            Stored = value
+        End If
         Dim anyChecked As Boolean = True
         Using f As New WMP_12_Library_Skin_Changer.Form1()
             AddHandler f.Load, Sub() anyChecked = f.Controls.OfType(Of RadioButton)().Any(Function(b) b.Checked)
             f.Show()
         End Using
         Assert.False(anyChecked)
+        Assert.NotNull(Registry.CurrentUser.OpenSubKey(PreferencesPath))
     End Sub
 End Class
